@@ -15,12 +15,11 @@ Public Class JobTests
     End Sub
 
     ' Runs the program as its Sub Main does; act is called once the sign-in window is shown.
-    Private Shared Function Run(ByVal act As Action(Of loginform.My.MyApplication)) As loginform.My.MyApplication
+    Private Shared Sub Run(ByVal act As Action(Of loginform.My.MyApplication))
         Dim app As New loginform.My.MyApplication()
         AddHandler Forms.Form1.Shown, Sub() act(app)
         app.Run(New String() {})
-        Return app
-    End Function
+    End Sub
 
     <Fact>
     Public Sub StartOpensSignInWindowAsMainForm()
