@@ -26,7 +26,11 @@ Public Class Form2
 
     Private Sub starttrofida()
         ' Opens the file through the Windows file association for .mdb files.
-        Diagnostics.Process.Start("C:\Program Files\Microsoft\Trofida 2009\Template.mdb")
+        Try
+            Diagnostics.Process.Start("C:\Program Files\Microsoft\Trofida 2009\Template.mdb")
+        Catch ex As ComponentModel.Win32Exception
+            MessageBox.Show("The forest database could not be opened: " & ex.Message, "FOREST DATA")
+        End Try
 
     End Sub
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click

@@ -6,6 +6,7 @@ Public Class JobTests
     Implements IDisposable
 
     Private Const trace As String = "/tmp/trofida-forestdata.log"
+    Private Const database As String = "/Program Files/Microsoft/Trofida 2009/Template.mdb"
 
     Private Shared Sub SignIn(ByVal user As String, ByVal pass As String)
         Forms.Form1.Show()
@@ -57,7 +58,34 @@ Public Class JobTests
             If IO.File.Exists(trace) Then Exit For
             Threading.Thread.Sleep(100)
         Next
-        Assert.Contains("/Program Files/Microsoft/Trofida 2009/Template.mdb", IO.File.ReadAllText(trace))
+        Assert.Contains(database, IO.File.ReadAllText(trace))
+    End Sub
+
+    <Fact>
+    Public Sub ForestDataWithoutTheDatabaseShowsMessageAndStays()
+        Dim message As String = Nothing
+        Dim closer As New Windows.Forms.Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Windows.Forms.Form In Application.OpenForms
+                                        If Not TypeOf f Is loginform.Form1 AndAlso Not TypeOf f Is loginform.Form2 Then
+                                            closer.Stop()
+                                            message = f.Text
+                                            f.Close()
+                                            Exit For
+                                        End If
+                                    Next
+                                End Sub
+        SignIn("admin", "trofida")
+        IO.File.Move(database, database & ".away")
+        Try
+            closer.Start()
+            Forms.Form2.btnforestdata.PerformClick()
+        Finally
+            closer.Dispose()
+            IO.File.Move(database & ".away", database)
+        End Try
+        Assert.Equal("FOREST DATA", message)
+        Assert.True(Forms.Form2.Visible)
     End Sub
 
     <Fact>
