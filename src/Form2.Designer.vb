@@ -28,12 +28,12 @@ Partial Class Form2
         Me.InstructionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AboutTROFIDAToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SystemToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.RestartToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.LogOffToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.Label1 = New System.Windows.Forms.Label
         Me.txtdisplay = New System.Windows.Forms.TextBox
         Me.txtdisplay1 = New System.Windows.Forms.TextBox
         Me.btnforestdata = New System.Windows.Forms.Button
-        Me.btntrofida = New System.Windows.Forms.Button
+        Me.btnabout = New System.Windows.Forms.Button
         Me.btninstructions = New System.Windows.Forms.Button
         Me.btnexit = New System.Windows.Forms.Button
         Me.pic = New System.Windows.Forms.PictureBox
@@ -93,16 +93,16 @@ Partial Class Form2
         '
         'SystemToolStripMenuItem
         '
-        Me.SystemToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RestartToolStripMenuItem})
+        Me.SystemToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LogOffToolStripMenuItem})
         Me.SystemToolStripMenuItem.Name = "SystemToolStripMenuItem"
         Me.SystemToolStripMenuItem.Size = New System.Drawing.Size(54, 20)
         Me.SystemToolStripMenuItem.Text = "&System"
         '
-        'RestartToolStripMenuItem
+        'LogOffToolStripMenuItem
         '
-        Me.RestartToolStripMenuItem.Name = "RestartToolStripMenuItem"
-        Me.RestartToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.RestartToolStripMenuItem.Text = "Log Off"
+        Me.LogOffToolStripMenuItem.Name = "LogOffToolStripMenuItem"
+        Me.LogOffToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.LogOffToolStripMenuItem.Text = "Log Off"
         '
         'Label1
         '
@@ -152,17 +152,17 @@ Partial Class Form2
         Me.btnforestdata.Text = "FOREST DATA"
         Me.btnforestdata.UseVisualStyleBackColor = True
         '
-        'btntrofida
+        'btnabout
         '
-        Me.btntrofida.FlatAppearance.BorderColor = System.Drawing.Color.Green
-        Me.btntrofida.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.btntrofida.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btntrofida.Location = New System.Drawing.Point(703, 153)
-        Me.btntrofida.Name = "btntrofida"
-        Me.btntrofida.Size = New System.Drawing.Size(135, 62)
-        Me.btntrofida.TabIndex = 5
-        Me.btntrofida.Text = "ABOUT TROFIDA"
-        Me.btntrofida.UseVisualStyleBackColor = True
+        Me.btnabout.FlatAppearance.BorderColor = System.Drawing.Color.Green
+        Me.btnabout.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.btnabout.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnabout.Location = New System.Drawing.Point(703, 153)
+        Me.btnabout.Name = "btnabout"
+        Me.btnabout.Size = New System.Drawing.Size(135, 62)
+        Me.btnabout.TabIndex = 5
+        Me.btnabout.Text = "ABOUT TROFIDA"
+        Me.btnabout.UseVisualStyleBackColor = True
         '
         'btninstructions
         '
@@ -206,7 +206,7 @@ Partial Class Form2
         Me.Controls.Add(Me.pic)
         Me.Controls.Add(Me.btnexit)
         Me.Controls.Add(Me.btninstructions)
-        Me.Controls.Add(Me.btntrofida)
+        Me.Controls.Add(Me.btnabout)
         Me.Controls.Add(Me.btnforestdata)
         Me.Controls.Add(Me.txtdisplay1)
         Me.Controls.Add(Me.txtdisplay)
@@ -233,11 +233,11 @@ Partial Class Form2
     Friend WithEvents InstructionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents AboutTROFIDAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RestartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LogOffToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents txtdisplay As System.Windows.Forms.TextBox
     Friend WithEvents txtdisplay1 As System.Windows.Forms.TextBox
     Friend WithEvents btnforestdata As System.Windows.Forms.Button
-    Friend WithEvents btntrofida As System.Windows.Forms.Button
+    Friend WithEvents btnabout As System.Windows.Forms.Button
     Friend WithEvents btninstructions As System.Windows.Forms.Button
     Friend WithEvents btnexit As System.Windows.Forms.Button
     Friend WithEvents pic As System.Windows.Forms.PictureBox

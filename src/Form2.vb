@@ -65,7 +65,7 @@ Public Class Form2
 
     End Sub
 
-    Private Sub RestartToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RestartToolStripMenuItem.Click
+    Private Sub LogOffToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogOffToolStripMenuItem.Click
         ' Hidden rather than closed, because closing would raise FormClosed and end the
         ' application.
         Me.Hide()
@@ -85,7 +85,7 @@ Public Class Form2
         dspinstructions()
     End Sub
 
-    Private Sub btntrofida_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btntrofida.Click
+    Private Sub btnabout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnabout.Click
         dspabout()
     End Sub
 

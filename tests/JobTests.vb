@@ -91,7 +91,7 @@ Public Class JobTests
     <Fact>
     Public Sub AboutShowsAboutText()
         SignIn("admin", "trofida")
-        Forms.Form2.btntrofida.PerformClick()
+        Forms.Form2.btnabout.PerformClick()
         Assert.Equal("ABOUT TROFIDA", Forms.Form2.Label1.Text)
         Assert.True(Forms.Form2.txtdisplay.Visible)
         Assert.Equal(loginform.My.Resources.about, Forms.Form2.txtdisplay.Text)
@@ -111,7 +111,7 @@ Public Class JobTests
     <Fact>
     Public Sub LogOffThenSignInAgain()
         SignIn("admin", "trofida")
-        Forms.Form2.RestartToolStripMenuItem.PerformClick()
+        Forms.Form2.LogOffToolStripMenuItem.PerformClick()
         Assert.True(Forms.Form1.Visible)
         Assert.False(Forms.Form2.Visible)
         SignIn("admin", "trofida")
