@@ -24,7 +24,7 @@ Partial Class Form2
         Me.DatabaseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.OpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.AboutTrofToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.TROFIDAToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.InstructionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AboutTROFIDAToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SystemToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -43,7 +43,7 @@ Partial Class Form2
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DatabaseToolStripMenuItem, Me.AboutTrofToolStripMenuItem, Me.SystemToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DatabaseToolStripMenuItem, Me.TROFIDAToolStripMenuItem, Me.SystemToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(888, 24)
@@ -71,13 +71,13 @@ Partial Class Form2
         Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(143, 22)
         Me.ExitToolStripMenuItem.Text = "E&xit"
         '
-        'AboutTrofToolStripMenuItem
+        'TROFIDAToolStripMenuItem
         '
-        Me.AboutTrofToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InstructionsToolStripMenuItem, Me.AboutTROFIDAToolStripMenuItem})
-        Me.AboutTrofToolStripMenuItem.Name = "AboutTrofToolStripMenuItem"
-        Me.AboutTrofToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
-        Me.AboutTrofToolStripMenuItem.Size = New System.Drawing.Size(64, 20)
-        Me.AboutTrofToolStripMenuItem.Text = "&TROFIDA"
+        Me.TROFIDAToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InstructionsToolStripMenuItem, Me.AboutTROFIDAToolStripMenuItem})
+        Me.TROFIDAToolStripMenuItem.Name = "TROFIDAToolStripMenuItem"
+        Me.TROFIDAToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
+        Me.TROFIDAToolStripMenuItem.Size = New System.Drawing.Size(64, 20)
+        Me.TROFIDAToolStripMenuItem.Text = "&TROFIDA"
         '
         'InstructionsToolStripMenuItem
         '
@@ -226,7 +226,7 @@ Partial Class Form2
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents DatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutTrofToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TROFIDAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SystemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
